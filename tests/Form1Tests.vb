@@ -66,8 +66,9 @@ Public Class Form1Tests
     <Test>
     Public Sub StartOnTypedValuesDrawsTheUpperDiscWithGridLinesEvery005()
         Start()
-        TypeIn("30", "1.0", "-0.5", "0.5")
+        TypeIn("30.4", "1.0", "-0.5", "0.5")
         Start()
+        ' The count is a whole number, and the box shows the one that was used.
         Assert.That(Text("TextBox1"), [Is].EqualTo("30"))
         ' The step is 1/540: column 270 is x 0 and row 270 is y 0.5, the disc's centre; row 257
         ' (y 0.524) lies between two horizontal lines.
