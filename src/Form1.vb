@@ -64,12 +64,18 @@ Partial Public Class Form1
             TextBox2.Text = -xna - (3 / 4) * xs4
             TextBox3.Text = -xna + (1 / 4) * xs4
         End If
-        ' These are implicit conversions from text, so text that is not numeric raises an
-        ' InvalidCastException here.
-        i = TextBox1.Text
-        xn = TextBox2.Text
-        xx = TextBox3.Text
-        yx = TextBox4.Text
+        ' These are implicit conversions from text. Text that is not numeric stops START with
+        ' a message, and the click is not counted, so the next START shows the same help page.
+        Try
+            i = TextBox1.Text
+            xn = TextBox2.Text
+            xx = TextBox3.Text
+            yx = TextBox4.Text
+        Catch ex As InvalidCastException
+            qqq = qqq - 1
+            MsgBox("Please enter a number in each box.")
+            Exit Sub
+        End Try
         Dim gridSize As Integer = 540
         ' The horizontal step is also used vertically, so the bottom edge is top - (right -
         ' left). With the defaults the step is 3/540, about 0.00556, and rows run from 1.5

@@ -121,9 +121,26 @@ Public Class Form1Tests
     End Sub
 
     <Test>
-    Public Sub TextThatIsNotANumberMakesStartRaiseInvalidCast()
+    Public Sub TextThatIsNotANumberMakesStartAskForNumbersAndNotCount()
         Start()
+        Dim image = Ctl(Of PictureBox)("PictureBox1").Image
         Ctl(Of TextBox)("TextBox2").Text = "left"
-        Assert.Throws(Of InvalidCastException)(Sub() Start())
+        ' START's message box is modal, so a timer on the window's thread closes it.
+        Dim dialog As String = Nothing
+        Dim closer As New Timer() With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms
+                                        If open IsNot form Then dialog = open.Text : open.Close() : Exit For
+                                    Next
+                                End Sub
+        closer.Start()
+        Start()
+        closer.Dispose()
+        Assert.That(dialog, [Is].Not.Null, "no message box")
+        Assert.That(Ctl(Of PictureBox)("PictureBox1").Image, [Is].SameAs(image))
+        Assert.That(Ctl(Of Label)("Label8").Visible, [Is].True)
+        TypeIn("30", "1.0", "-0.5", "0.5")
+        Start()
+        Assert.That(Ctl(Of Label)("Label9").Visible And Not Ctl(Of Label)("Label8").Visible, [Is].True)
     End Sub
 End Class
