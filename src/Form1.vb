@@ -60,7 +60,7 @@ Partial Public Class Form1
         End If
         ' Half the time the window is mirrored onto the left edge of the disc, using the same
         ' xna and xs4.
-        If qqm = 1 And Rnd() > 1 / 2 Then
+        If qqq > 1 And qqm = 1 And Rnd() > 1 / 2 Then
             TextBox2.Text = -xna - (3 / 4) * xs4
             TextBox3.Text = -xna + (1 / 4) * xs4
         End If
@@ -215,8 +215,11 @@ Partial Public Class Form1
             If ct = 420 Then PictureBox8.Visible = False
             If ct = 480 Then PictureBox9.Visible = False
             If ct = 530 Then PictureBox10.Visible = False
+            Me.Update() '* Paints the hidden boxes now, as the loop holds the window's thread
         Next ct
+        Dim oldPix As Image = Me.PictureBox1.Image
         Me.PictureBox1.Image = dpix
+        If Not oldPix Is Nothing Then oldPix.Dispose()
         ' This shows the count that was actually used, including a randomly picked one.
         TextBox1.Text = i
         PictureBox2.Visible = True
