@@ -12,10 +12,10 @@ Partial Public Class Form1
     End Sub 'New
 
     ''' <summary>
-    ''' These fields keep their values between clicks: qqq counts START clicks, and qqm is 1
+    ''' These fields keep their values between clicks: startClicks counts START clicks, and autoMode is 1
     ''' while automatic mode is on.
     ''' </summary>
-    Dim i, qq, qqm, qqq As Integer
+    Dim i, imageClicks, autoMode, startClicks As Integer
     Dim xn, xx, yx, xna As Double
 
     'RUN BUTTON
@@ -27,8 +27,8 @@ Partial Public Class Form1
         ' Pixels are written at indices 1 to 540 only, so the bitmap needs 541 per side and
         ' row and column 0 stay blank.
         Dim dpix As New Bitmap(541, 541)
-        qqq = qqq + 1 '* Number of RUN BUTTON clicks
-        If qqq = 1 Then
+        startClicks = startClicks + 1 '* Number of RUN BUTTON clicks
+        If startClicks = 1 Then
             Label8.Visible = True
             TextBox1.Text = 200
             TextBox2.Text = -1.5
@@ -43,7 +43,7 @@ Partial Public Class Form1
             "magenta lines in these discs are spaced every .05 units along the x and y axes."
         End If
         Dim xs4, xs As Double
-        If qqq > 1 And qqm = 1 Then
+        If startClicks > 1 And autoMode = 1 Then
             ' Int(Rnd() * 10) is 0 to 9, so the iteration count is one of 30, 31, 38, 57, 94,
             ' 155, 246, 373, 542 or 759.
             TextBox1.Text = Int(Rnd() * 10) ^ 3 + 30
@@ -60,7 +60,7 @@ Partial Public Class Form1
         End If
         ' Half the time the window is mirrored onto the left edge of the disc, using the same
         ' xna and xs4.
-        If qqq > 1 And qqm = 1 And Rnd() > 1 / 2 Then
+        If startClicks > 1 And autoMode = 1 And Rnd() > 1 / 2 Then
             TextBox2.Text = -xna - (3 / 4) * xs4
             TextBox3.Text = -xna + (1 / 4) * xs4
         End If
@@ -72,7 +72,7 @@ Partial Public Class Form1
             xx = TextBox3.Text
             yx = TextBox4.Text
         Catch ex As InvalidCastException
-            qqq = qqq - 1
+            startClicks = startClicks - 1
             MsgBox("Please enter a number in each box.")
             Exit Sub
         End Try
@@ -87,7 +87,7 @@ Partial Public Class Form1
         ' Int((b + |v|) * 100) Mod 5 = 1 when |v| is near a multiple of 0.05. For example, |v|
         ' = 0.05 gives Int(6.45) = 6, and 6 Mod 5 = 1. Each magenta line is 0.01 units wide.
         b = .0145
-        If qqq = 2 Then
+        If startClicks = 2 Then
             Label8.Visible = False
             Label9.Visible = True
             Label5.Text = "Duality's perfection includes its symmetry about the x and y " & _
@@ -99,7 +99,7 @@ Partial Public Class Form1
             "and the center of the disc. Thus the pattern of these values is a grid of perfectly " & _
             "straight vertical and horizontal lines."
         End If
-        If qqq = 3 Then
+        If startClicks = 3 Then
             Label9.Visible = False
             Label10.Visible = True
             Label5.Text = "The unit-diameter main discs reflect the fact that in nature " & _
@@ -111,7 +111,7 @@ Partial Public Class Form1
             "or pairs of Mandelbrot-type patterns. When the disturbances are unbalanced, Duality's symmetry " & _
             "and other special features are lost."
         End If
-        If qqq = 4 Then
+        If startClicks = 4 Then
             Label10.Visible = False
             Label11.Visible = True
             Label5.Text = "Duality reflects important aspects of reality, including the intriguing " & _
@@ -120,7 +120,7 @@ Partial Public Class Form1
             "complex forms of matter can have causes which are difficult to perceive. It is an " & _
             "example of how our system of mathematics helps understand nature."
         End If
-        If qqq = 5 Then
+        If startClicks = 5 Then
             Label11.Visible = False
             Label12.Visible = True
             Label5.Text = "Distances to features in the pattern can be estimated by keeping in mind " & _
@@ -130,7 +130,7 @@ Partial Public Class Form1
             "the longer the time to produce a pattern. If you enter large numbers of iterations " & _
             "(e.g. 5000), be prepared to wait for the pattern to appear."
         End If
-        If qqq > 5 Then
+        If startClicks > 5 Then
             Label12.Visible = False
             Label13.Visible = True
             Label5.Text = "If you click on the Duality pattern you will see a light " & _
@@ -234,11 +234,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        qq = qq + 1
+        imageClicks = imageClicks + 1
         ' Odd-numbered clicks on the image turn automatic mode on and show the light blue bar.
         ' Even-numbered clicks turn it off.
-        qqm = qq Mod 2
-        If qqm = 1 Then
+        autoMode = imageClicks Mod 2
+        If autoMode = 1 Then
             Label7.Visible = True
         Else
             Label7.Visible = False
