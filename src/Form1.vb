@@ -12,8 +12,8 @@ Partial Public Class Form1
     End Sub 'New
 
     ''' <summary>
-    ''' These fields keep their values between clicks: startClicks counts START clicks, and autoMode is 1
-    ''' while automatic mode is on.
+    ''' These fields keep their values between clicks: startClicks counts START clicks, and
+    ''' autoMode is 1 while automatic mode is on.
     ''' </summary>
     Dim i, imageClicks, autoMode, startClicks As Integer
     Dim xn, xx, yx, xna As Double
